@@ -525,3 +525,77 @@ Public Class Categorias
         End Property
     End Class
 End Class
+
+Namespace CategoriasTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class CategoriesTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Npgsql.NpgsqlDataAdapter
+        
+        Private _connection As Global.Npgsql.NpgsqlConnection
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me._connection = New Global.Npgsql.NpgsqlConnection(Global.evroNor.My.MySettings.Default.NORTHWNDConnectionString)
+            Me._adapter = New Global.Npgsql.NpgsqlDataAdapter("SELECT CategoryID, CategoryName, Description FROM Categories ORDER BY CategoryID", Me._connection)
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = Me._adapter.TableMappings.Add("Table", "Categories")
+            tableMapping.ColumnMappings.Add("categoryid", "CategoryID")
+            tableMapping.ColumnMappings.Add("categoryname", "CategoryName")
+            tableMapping.ColumnMappings.Add("description", "Description")
+            Me._adapter.UpdateCommand = Me.NewCommand("UPDATE Categories SET CategoryName = @CategoryName, Description = @Description WHERE CategoryID = @Original_CategoryID AND CategoryName = @Original_CategoryName")
+            Me._adapter.UpdateCommand.Parameters.Add("CategoryName", Global.NpgsqlTypes.NpgsqlDbType.Varchar, 15, "CategoryName")
+            Me._adapter.UpdateCommand.Parameters.Add("Description", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "Description")
+            Me._adapter.UpdateCommand.Parameters.Add("Original_CategoryID", Global.NpgsqlTypes.NpgsqlDbType.Integer, 0, "CategoryID").SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add("Original_CategoryName", Global.NpgsqlTypes.NpgsqlDbType.Varchar, 15, "CategoryName").SourceVersion = Global.System.Data.DataRowVersion.Original
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Function NewCommand(ByVal commandText As String) As Global.Npgsql.NpgsqlCommand
+            Return New Global.Npgsql.NpgsqlCommand(commandText, Me._connection)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Function ExecuteNonQuery(ByVal command As Global.Npgsql.NpgsqlCommand) As Integer
+            Me._connection.Open
+            Try 
+                Return command.ExecuteNonQuery
+            Finally
+                Me._connection.Close
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Overloads Function Fill(ByVal dataTable As Global.evroNor.Categorias.CategoriesDataTable) As Integer
+            dataTable.Clear
+            Return Me._adapter.Fill(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Overloads Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me._adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Overloads Function Insert(ByVal CategoryName As String, ByVal Description As String) As Integer
+            Dim command As Global.Npgsql.NpgsqlCommand = Me.NewCommand("INSERT INTO Categories (CategoryName, Description) VALUES (@CategoryName, @Description)")
+            command.Parameters.AddWithValue("CategoryName", CategoryName)
+            command.Parameters.AddWithValue("Description", Description)
+            Return Me.ExecuteNonQuery(command)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Overloads Function Delete(ByVal Original_CategoryID As Integer, ByVal Original_CategoryName As String) As Integer
+            Dim command As Global.Npgsql.NpgsqlCommand = Me.NewCommand("DELETE FROM Categories WHERE CategoryID = @Original_CategoryID AND CategoryName = @Original_CategoryName")
+            command.Parameters.AddWithValue("Original_CategoryID", Original_CategoryID)
+            command.Parameters.AddWithValue("Original_CategoryName", Original_CategoryName)
+            Return Me.ExecuteNonQuery(command)
+        End Function
+    End Class
+End Namespace
