@@ -90,7 +90,7 @@ Public Class Form1
             ' Only btnNovo can leave indice equal to Count, because exibirDados keeps it at most
             ' Count - 1.
             If indice = Categorias.Count Then
-                taCategorias.Insert(txtCategoriaNome.Text, txtCategoriaDescricao.Text)
+                taCategorias.Insert(txtCategoriaNome.Text.Trim, txtCategoriaDescricao.Text.Trim)
             Else
                 Categorias(indice).CategoryName = txtCategoriaNome.Text.Trim
                 Categorias(indice).Description = txtCategoriaDescricao.Text.Trim
@@ -111,8 +111,8 @@ Public Class Form1
         If MsgBox("Confirma exclusão deste registro ?", MsgBoxStyle.YesNo, "Excluir registro") = MsgBoxResult.Yes Then
             Try
                 Dim taCategorias As New CategoriasTableAdapters.CategoriesTableAdapter
-                ' The delete uses the ID and trimmed name from the boxes, not the table row.
-                taCategorias.Delete(txtCategoriaID.Text, txtCategoriaNome.Text.Trim)
+                ' The delete matches the row as it was read, whatever the boxes hold now.
+                taCategorias.Delete(Categorias(indice).CategoryID, Categorias(indice).CategoryName)
                 Categorias.Clear()
                 taCategorias.Fill(Categorias)
                 taCategorias.Dispose()
@@ -127,8 +127,8 @@ Public Class Form1
     End Sub
 
     Private Sub txtCategoriaNome_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtCategoriaNome.Validating
-        ' Cancel keeps focus here until text is typed. Only an empty string fails, so spaces pass.
-        If txtCategoriaNome.Text = "" Then
+        ' Cancel keeps focus here until text is typed. Spaces alone fail too, as the save trims them.
+        If txtCategoriaNome.Text.Trim = "" Then
             Me.trataErro.SetError(sender, "Digite o nome da categoria")
             e.Cancel = True
         Else
@@ -138,7 +138,7 @@ Public Class Form1
     End Sub
 
     Private Sub txtCategoriaDescricao_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtCategoriaDescricao.Validating
-        If txtCategoriaDescricao.Text = "" Then
+        If txtCategoriaDescricao.Text.Trim = "" Then
             Me.trataErro.SetError(sender, "Digite a descrição da categoria")
             e.Cancel = True
         Else

@@ -65,6 +65,7 @@ Public Class CategoriasTests
         Assert.Equal({"Confirma exclusão deste registro ?"}, Click(form, "btnExcluir", "No"))
         Assert.Equal(8, Names().Count)
         Assert.Equal("Confections", form.txtCategoriaNome.Text)
+        form.txtCategoriaNome.Text = "Sweets"
         Click(form, "btnExcluir", "Yes")
         Assert.DoesNotContain("Confections", Names())
         Assert.Equal("Condiments", form.txtCategoriaNome.Text)
