@@ -23,7 +23,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Public Sub exibirDados()
+    Public Shadows Sub exibirDados()
         'Public para acessar form de fora
         'Trata extremos de navegação
         If indice < 0 Then
