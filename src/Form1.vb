@@ -78,8 +78,7 @@ Public Class Form1
             ' InStr returns a position, so any control whose type name contains TextBox is
             ' cleared, including the read-only ID box.
             If InStr(ctl.GetType.ToString, "TextBox") Then
-                Dim txt As TextBox = ctl
-                txt.Text = ""
+                ctl.Text = ""
             End If
         Next
     End Sub
